@@ -1,0 +1,57 @@
+Partial Class Form01Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents Btn_License_LocalRelease As System.Windows.Forms.Button
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents PanelMenu06_31 As System.Windows.Forms.Panel
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_License_DeleteCode As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_License_LocalReleaseReturn As System.Windows.Forms.Button
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents Btn_License_LocalRelease_Cancel As System.Windows.Forms.Button
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents Label_SeihinID As System.Windows.Forms.Label
+    Friend WithEvents Label_SeihinPS As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents TextBox_MyOffice_PostNo As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents LinkLbl_New_SampleMsg1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Lbl_New_SampleMsg3 As System.Windows.Forms.Label
+    Friend WithEvents WebBrowserVersionInfo As System.Windows.Forms.WebBrowser
+    Friend WithEvents PanelMenuごみ箱 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_Home_SamleTitle As System.Windows.Forms.Label
+    Friend WithEvents Label_Title01 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Home_Infomation As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Home_Download As System.Windows.Forms.Label
+    Friend WithEvents BtnMenu01_Infomation_X As System.Windows.Forms.PictureBox
+    Friend WithEvents BtnMenu01_Download As System.Windows.Forms.PictureBox
+    Friend WithEvents BtnMenu01_Infomation As System.Windows.Forms.PictureBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents ChkBox_New_GuideShow As System.Windows.Forms.CheckBox
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_MyOffice_PostNo_R As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_MyOffice_PostNo_F As System.Windows.Forms.TextBox
+End Class
