@@ -22,39 +22,39 @@ Partial Public Class Form01Main 'メインフォーム
     ''' missing or unreadable file therefore fails construction of the form itself. GDI+ keeps each
     ''' file open while its Image is alive.
     ''' </summary>
-    Dim img_01_formbackground As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\background\background01.jpg")
-    Dim img_02_formbackground As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\background\background02.jpg")
-    Dim img_03_formbackground As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\background\background03.jpg")
-    Dim img_05_formbackground As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\background\background05.jpg")
-    Dim img_06_formbackground As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\background\background06.jpg")
-    Dim img_07_formbackground As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\background\background07.jpg")
+    Dim img_01_formbackground As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/background/background01.jpg")
+    Dim img_02_formbackground As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/background/background02.jpg")
+    Dim img_03_formbackground As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/background/background03.jpg")
+    Dim img_05_formbackground As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/background/background05.jpg")
+    Dim img_06_formbackground As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/background/background06.jpg")
+    Dim img_07_formbackground As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/background/background07.jpg")
 #End Region
 
 #Region "フォーム選択時のボタンnormal画像をロード"
-    Dim img_menu01_normal As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\menu\01\menu01-normal.bmp")
-    Dim img_menu02_normal As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\menu\02\menu02-normal.bmp")
-    Dim img_menu03_normal As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\menu\03\menu03-normal.bmp")
-    Dim img_menu05_normal As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\menu\05\menu05-normal.bmp")
-    Dim img_menu06_normal As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\menu\06\menu06-normal.bmp")
-    Dim img_menu07_normal As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\menu\07\menu07-normal.bmp")
+    Dim img_menu01_normal As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/menu/01/menu01-normal.bmp")
+    Dim img_menu02_normal As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/menu/02/menu02-normal.bmp")
+    Dim img_menu03_normal As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/menu/03/menu03-normal.bmp")
+    Dim img_menu05_normal As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/menu/05/menu05-normal.bmp")
+    Dim img_menu06_normal As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/menu/06/menu06-normal.bmp")
+    Dim img_menu07_normal As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/menu/07/menu07-normal.bmp")
 #End Region
 
 #Region "フォーム選択時のボタンunderline画像をロード"
-    Dim img_menu01_underline As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\menu\01\menu01-underline.bmp")
-    Dim img_menu02_underline As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\menu\02\menu02-underline.bmp")
-    Dim img_menu03_underline As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\menu\03\menu03-underline.bmp")
-    Dim img_menu05_underline As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\menu\05\menu05-underline.bmp")
-    Dim img_menu06_underline As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\menu\06\menu06-underline.bmp")
-    Dim img_menu07_underline As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\images\main\menu\07\menu07-underline.bmp")
+    Dim img_menu01_underline As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/menu/01/menu01-underline.bmp")
+    Dim img_menu02_underline As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/menu/02/menu02-underline.bmp")
+    Dim img_menu03_underline As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/menu/03/menu03-underline.bmp")
+    Dim img_menu05_underline As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/menu/05/menu05-underline.bmp")
+    Dim img_menu06_underline As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/menu/06/menu06-underline.bmp")
+    Dim img_menu07_underline As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "/images/main/menu/07/menu07-underline.bmp")
 #End Region
 
 #Region "フォーム選択時のボタンselect画像をロード"
-    Dim img_menu01_select As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath + "\images\main\menu\01\menu01-select.bmp")
-    Dim img_menu02_select As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath + "\images\main\menu\02\menu02-select.bmp")
-    Dim img_menu03_select As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath + "\images\main\menu\03\menu03-select.bmp")
-    Dim img_menu05_select As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath + "\images\main\menu\05\menu05-select.bmp")
-    Dim img_menu06_select As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath + "\images\main\menu\06\menu06-select.bmp")
-    Dim img_menu07_select As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath + "\images\main\menu\07\menu07-select.bmp")
+    Dim img_menu01_select As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath + "/images/main/menu/01/menu01-select.bmp")
+    Dim img_menu02_select As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath + "/images/main/menu/02/menu02-select.bmp")
+    Dim img_menu03_select As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath + "/images/main/menu/03/menu03-select.bmp")
+    Dim img_menu05_select As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath + "/images/main/menu/05/menu05-select.bmp")
+    Dim img_menu06_select As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath + "/images/main/menu/06/menu06-select.bmp")
+    Dim img_menu07_select As Drawing.Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath + "/images/main/menu/07/menu07-select.bmp")
 #End Region
 
     ''' <summary>

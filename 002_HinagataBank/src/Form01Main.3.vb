@@ -21,12 +21,113 @@ Partial Public Class Form01Main
 #Region " メニュー ボタンイベント・確認ダイアログOKボタン 入力順処理"
 
 #Region " リボン メニューボタンイベント"
+    Private Sub PicBox_Menu01_Click(sender As Object, e As EventArgs) Handles PicBox_Menu01.Click
+        Call f_menu_select(0, 1)
+        Call f_menu_select(1, 3)
+    End Sub
+
+    Private Sub PicBox_Menu02_Click(sender As Object, e As EventArgs) Handles PicBox_Menu02.Click, BtnMenu01_New.Click, Lbl_Home_New.Click
+        Call f_menu_select(0, 1)
+        Call f_menu_select(2, 3)
+    End Sub
+
+    Private Sub PicBox_Menu03_Click(sender As Object, e As EventArgs) Handles PicBox_Menu03.Click, BtnMenu01_Open.Click, Lbl_Home_FileOpen.Click
+        Call f_menu_select(0, 1)
+        Call f_menu_select(3, 3)
+    End Sub
+
+    Private Sub PicBox_Menu05_Click(sender As Object, e As EventArgs) Handles PicBox_Menu05.Click, BtnMenu01_MyOffice.Click, Lbl_Home_MyOffice.Click
+        Call f_menu_select(0, 1)
+        Call f_menu_select(5, 3)
+    End Sub
+
+    Private Sub PicBox_Menu06_Click(sender As Object, e As EventArgs) Handles PicBox_Menu06.Click, BtnMenu01_License.Click, Lbl_Home_License.Click
+        Call f_menu_select(0, 1)
+        Call f_menu_select(6, 3)
+    End Sub
+
+    Private Sub PicBox_Menu07_Click(sender As Object, e As EventArgs) Handles PicBox_Menu07.Click, BtnMenu01_support.Click, Lbl_Home_Support.Click
+        Call f_menu_select(0, 1)
+        Call f_menu_select(7, 3)
+    End Sub
 #End Region
 #Region " リボンページ    選択"
+    ''' <summary>
+    ''' メニュー選択（iMode 1:全メニューを初期化 3:iMenuのメニューを選択しページを表示）
+    ''' </summary>
+    ''' <param name="iMenu">メニュー番号(1,2,3,5,6,7)</param>
+    ''' <param name="iMode">1:初期化 3:選択</param>
+    Private Sub f_menu_select(ByVal iMenu As Integer, ByVal iMode As Integer)
+        Dim picMenu() As PictureBox = {PicBox_Menu01, PicBox_Menu02, PicBox_Menu03, PicBox_Menu05, PicBox_Menu06, PicBox_Menu07}
+        Dim pnlLicense() As Panel = {PanelMenu06_01, PanelMenu06_02, PanelMenu06_10, PanelMenu06_20, PanelMenu06_21, PanelMenu06_30, PanelMenu06_31}
+        ' ライセンスのページはライセンスモードで決まる
+        Dim pnlMenu() As Panel = {PanelMenu01, PanelMenu02, PanelMenu03, PanelMenu05, pnlLicense(Array.IndexOf(New Integer() {1, 2, 10, 20, 21, 30, 31}, iLicenceMode)), PanelMenu07}
+
+        Select Case iMode
+            Case 1
+                Call f_menu_init(picMenu)
+                For Each pnl As Panel In pnlMenu
+                    pnl.Visible = False
+                Next
+                For Each pnl As Panel In pnlLicense
+                    pnl.Visible = False
+                Next
+            Case 3
+                Dim i As Integer = Array.IndexOf(New Integer() {1, 2, 3, 5, 6, 7}, iMenu)
+                Dim imgSelect() As Drawing.Image = {img_menu01_select, img_menu02_select, img_menu03_select, img_menu05_select, img_menu06_select, img_menu07_select}
+                Dim imgBackground() As Drawing.Image = {img_01_formbackground, img_02_formbackground, img_03_formbackground, img_05_formbackground, img_06_formbackground, img_07_formbackground}
+
+                picMenu(i).Image = imgSelect(i)
+                picMenu(i).Size = New Size(MenuSelectSizeX, MenuSelectSizeY)
+                picMenu(i).Location = New Point(MenuSelectLocationX + i * (MenuSelectSizeX + MenuSpasePic), MenuSelectLocationY)
+                Me.BackgroundImage = imgBackground(i)
+
+                If iMenu = 2 Then
+                    ' 新規作成：サンプルモードと製品版で表示を切り替える
+                    For Each ctlSample As Control In New Control() {Lbl_New_SamleTitle, Lbl_New_SampleMsg1, Lbl_New_SampleMsg2, Lbl_New_SampleMsg3, LinkLbl_New_SampleMsg1, BtnNew_Sample}
+                        ctlSample.Visible = boSampleMode
+                    Next
+                    For Each ctlNormal As Control In New Control() {Lbl_New_Message1, Lbl_New_Message2, BtnNew_Open}
+                        ctlNormal.Visible = Not boSampleMode
+                    Next
+                    Lbl_New_Message1.Location = New Point(LblNewMessage1LocationX, LblNewMessage1LocationY)
+                    Lbl_New_Message2.Location = New Point(LblNewMessage2LocationX, LblNewMessage2LocationY)
+                    BtnNew_Open.Location = New Point(BtnNewOpenLocationX, BtnNewOpenLocationY)
+                    Lbl_New_SampleMsg1.Location = New Point(LblNewMessage1LocationX, LblNewMessage1LocationY)
+                    Lbl_New_SampleMsg2.Location = New Point(LblNewMessage2LocationX, LblNewMessage2LocationY)
+                    Lbl_New_SampleMsg3.Location = New Point(LblNewMessage3LocationX, LblNewMessage3LocationY)
+                    LinkLbl_New_SampleMsg1.Location = New Point(LblNewMessage4LocationX, LblNewMessage4LocationY)
+                    BtnNew_Sample.Location = New Point(BtnNewOpenLocationX, BtnNewOpenLocationY)
+                    If boSampleMode Then
+                        DATA_PATH = DATA_PATH_SAMPLE
+                    Else
+                        DATA_PATH = DATA_PATH_DEFAULT
+                    End If
+                ElseIf iMenu = 7 Then
+                    ' サポート：バージョン番号
+                    Lbl_Support_VersionNo.Text = My.Application.Info.Version.ToString()
+                End If
+
+                pnlMenu(i).Location = New Point(MainPanelLocationX, MainPanelLocationY)
+                pnlMenu(i).Size = New Size(MainPanelSizeX, MainPanelSizeY)
+                pnlMenu(i).Visible = True
+        End Select
+    End Sub
 #End Region
 
 #Region " ボタン色初期化 ・ ボタン位置初期化"
+    ''' <summary>
+    ''' 全メニューのボタンをnormal画像・位置に戻す
+    ''' </summary>
+    Private Sub f_menu_init(ByVal picMenu() As PictureBox)
+        Dim imgNormal() As Drawing.Image = {img_menu01_normal, img_menu02_normal, img_menu03_normal, img_menu05_normal, img_menu06_normal, img_menu07_normal}
 
+        For i As Integer = 0 To picMenu.Length - 1
+            picMenu(i).Image = imgNormal(i)
+            picMenu(i).Size = New Size(MenuNormalSizeX, MenuNormalSizeY)
+            picMenu(i).Location = New Point(MenuNormalLocationX + i * (MenuNormalSizeX + MenuSpasePic), MenuNormalLocationY)
+        Next
+    End Sub
 #End Region
 
 
