@@ -593,6 +593,31 @@ Partial Public Class Form01Main
     End Sub
 #End Region
 
+#Region " 会社情報 登録処理"
+    Private Sub BtnMyOfficeResist_Click(sender As Object, e As EventArgs) Handles BtnMyOfficeResist.Click
+        Try
+            ' コンストラクタで読み込む値をそのまま書き込む（ComboBoxは表示文字で復元する）
+            Dim regKey As RegistryKey = Registry.CurrentUser.CreateSubKey(REG_SUB_KEY_MYOFFICE_PATH)
+            regKey.SetValue(REG_KEY_LICENSE_NAME, CmbBox_MyOffice_License.Text, RegistryValueKind.String)
+            regKey.SetValue(REG_KEY_LICENSE_UPDATENO, CmbBox_MyOffice_UpdateNo.Text, RegistryValueKind.String)
+            regKey.SetValue(REG_KEY_LICENSE_NO, TextBox_MyOffice_LicenseNo.Text, RegistryValueKind.String)
+            regKey.SetValue(REG_KEY_COMPANY_NAME, TextBox_MyOffice_Company_Name.Text, RegistryValueKind.String)
+            regKey.SetValue(REG_KEY_POST_NO, TextBox_MyOffice_PostNo_F.Text & "-" & TextBox_MyOffice_PostNo_R.Text, RegistryValueKind.String)
+            regKey.SetValue(REG_KEY_ADDRESS, TextBox_MyOffice_Address.Text, RegistryValueKind.String)
+            regKey.SetValue(REG_KEY_EXTRA_LIST1, CmbBox_MyOffice_ExtraList1.Text, RegistryValueKind.String)
+            regKey.SetValue(REG_KEY_EXTRA_TEXT1, TextBox_MyOffice_ExtraText1.Text, RegistryValueKind.String)
+            regKey.SetValue(REG_KEY_EXTRA_LIST2, CmbBox_MyOffice_ExtraList2.Text, RegistryValueKind.String)
+            regKey.SetValue(REG_KEY_EXTRA_TEXT2, TextBox_MyOffice_ExtraText2.Text, RegistryValueKind.String)
+            regKey.Close()
+
+            MsgBox("会社情報を登録しました。", MsgBoxStyle.Information, APP_NAME & "-会社情報")
+        Catch ex As Exception
+            Call Class99log.LogTextLogWrite(LOG_PATH, ex.ToString, LOG_NAME)
+            MsgBox("会社情報の登録に失敗しました。", MsgBoxStyle.Critical, APP_NAME & "-会社情報")
+        End Try
+    End Sub
+#End Region
+
 #Region " I/O連携関数 仮関数"
 #End Region
 
