@@ -117,7 +117,7 @@ Public Class Class02Common
                                       Optional ByRef sWebAuthCode As String = "",
                                       Optional ByRef sHDD As String = "",
                                       Optional ByRef sCPU As String = "",
-                                      Optional ByVal sBIOS As String = "") As Boolean
+                                      Optional ByRef sBIOS As String = "") As Boolean
         Try
             Dim key As RegistryKey = Registry.CurrentUser.OpenSubKey(REG_SUB_KEY_SETTING_PATH, False)
             If key Is Nothing Then
@@ -219,7 +219,7 @@ Public Class Class02Common
 #Region "商品ID生成"
     Public Function getNewSehinID(Optional ByRef sHDD As String = "",
                                   Optional ByRef sCPU As String = "",
-                                  Optional ByVal sBIOS As String = "") As String
+                                  Optional ByRef sBIOS As String = "") As String
         Dim classHW As New Class03HardwareInfo
         Dim strSehinID As String = ""
         Dim strCode As String = ""

@@ -166,136 +166,7 @@ Partial Public Class Form01Main
             sInputPS = TextBox_License_FaxPassword_01.Text & TextBox_License_FaxPassword_02.Text
 
             If sSeihinPS = sInputPS Then
-                '===================================================================================
-
-                '   認証用レジストリの設定
-
-                '===================================================================================
-                Dim RegUser As Microsoft.Win32.RegistryKey
-                '----------------------------------------
-                '   I/Oに設定
-                '----------------------------------------
-                'HKEY_CURRENT_USER_Softwareキーを開く
-                RegUser = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(REG_SUB_KEY_SETTING_PATH, True)
-                'パスワードとサンプルモードに設定
-                RegUser.SetValue(REG_KEY_SEIHIN_PS, sSeihinPS, Microsoft.Win32.RegistryValueKind.String)
-                RegUser.SetValue(REG_KEY_SAMPLE, REG_VALUE_SAMPLE, Microsoft.Win32.RegistryValueKind.String)
-                RegUser.SetValue(REG_KEY_CHECK, REG_VALUE_EXCEL, Microsoft.Win32.RegistryValueKind.String)
-                'HKEY_CURRENT_USER_Softwareキーを閉じる
-                RegUser.Close()
-
-                ' 旧ｼﾘｰｽﾞ(地番BANK,額面BANK等々)ﾚｼﾞｽﾄﾘ情報
-                Try
-                    Dim RegOldSoftSetup01 As Microsoft.Win32.RegistryKey     ' 地番BANK\Setup
-                    Dim RegOldSoftSetup02 As Microsoft.Win32.RegistryKey     ' 額面BANK\Setup
-                    Dim RegOldSoftSetup03 As Microsoft.Win32.RegistryKey     ' BANK-OPT\Setup
-                    Dim RegOldSoftSetup04 As Microsoft.Win32.RegistryKey     ' ま～く
-
-                    '===================================================================================
-                    '   旧ｼﾘｰｽﾞでCDｷｰを入力させない為とパスを自動入力にしとく為　※データ作成用にパスのみ設定
-                    '===================================================================================
-                    'HKEY_CURRENT_USER_Softwareキーを開く
-                    RegOldSoftSetup01 = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(REG_OLD_SOFT_KEY_PATH01_SETUP, True)
-                    If RegOldSoftSetup01 Is Nothing Then
-                        '   キーがない場合は、キーを作成する
-                        RegOldSoftSetup01 = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(REG_OLD_SOFT_KEY_PATH01_SETUP)
-                    End If
-                    '「SC」の値を「1」とにする
-                    RegOldSoftSetup01.SetValue(REG_OLD_SOFT_KEY_OK, REG_OLD_SOFT_VALUE_1, Microsoft.Win32.RegistryValueKind.String)
-                    '「HKEY_CURRENT_USER_Softwareキー」を閉じる
-                    RegOldSoftSetup01.Close()
-                    'HKEY_CURRENT_USER_Softwareキーを開く
-                    RegOldSoftSetup02 = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(REG_OLD_SOFT_KEY_PATH02_SETUP, True)
-                    If RegOldSoftSetup02 Is Nothing Then
-                        '   キーがない場合は、キーを作成する
-                        RegOldSoftSetup02 = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(REG_OLD_SOFT_KEY_PATH02_SETUP)
-                    End If
-                    '「SC」の値を「1」とにする
-                    RegOldSoftSetup02.SetValue(REG_OLD_SOFT_KEY_OK, REG_OLD_SOFT_VALUE_1, Microsoft.Win32.RegistryValueKind.String)
-                    '「HKEY_CURRENT_USER_Softwareキー」を閉じる
-                    RegOldSoftSetup02.Close()
-                    'HKEY_CURRENT_USER_Softwareキーを開く
-                    RegOldSoftSetup03 = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(REG_OLD_SOFT_KEY_PATH03_SETUP, True)
-                    If RegOldSoftSetup03 Is Nothing Then
-                        '   キーがない場合は、キーを作成する
-                        RegOldSoftSetup03 = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(REG_OLD_SOFT_KEY_PATH03_SETUP)
-                    End If
-                    '「SC」の値を「1」とにする
-                    RegOldSoftSetup03.SetValue(REG_OLD_SOFT_KEY_OK, REG_OLD_SOFT_VALUE_1, Microsoft.Win32.RegistryValueKind.String)
-                    '「HKEY_CURRENT_USER_Softwareキー」を閉じる
-                    RegOldSoftSetup03.Close()
-                    'HKEY_CURRENT_USER_Softwareキーを開く
-                    RegOldSoftSetup04 = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(REG_OLD_SOFT_KEY_PATH04, True)
-                    If RegOldSoftSetup04 Is Nothing Then
-                        '   キーがない場合は、キーを作成する
-                        RegOldSoftSetup04 = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(REG_OLD_SOFT_KEY_PATH04)
-                    End If
-                    RegOldSoftSetup04.SetValue(REG_OLD_SOFT_KEY_CHECK, REG_OLD_SOFT_VALUE_EXCEL, Microsoft.Win32.RegistryValueKind.String)
-                    RegOldSoftSetup04.SetValue(REG_OLD_SOFT_KEY_DATAEXCEL, REG_OLD_SOFT_VALUE_OK, Microsoft.Win32.RegistryValueKind.String)
-                    '「HKEY_CURRENT_USER_Softwareキー」を閉じる
-                    RegOldSoftSetup04.Close()
-
-                    '-------------------
-                    '　認証情報作成
-                    '-------------------
-                    ' ﾊﾟｽ(Pass)情報の配列初期化
-                    gstrPerson = New String(4) {}
-
-                    ' 共通関数に かっこ 1〜4 まで、セット！
-                    gstrPerson = ClsCommom.DisplayTypeAndAddress(True)
-
-                    ' 拡縮・正規サイズ追加(DisplayTypeAndAddress)
-                    ' (1) 出力処理情報
-                    '  200601XX:OFF / 20060901:ON         '2006/09/20
-                    gstrPerson(2) = CStr(True)
-
-                    ' ４：マイコレクション・地番bank　社員情報出力  2007/03/16
-                    gstrPerson(3) = CStr(False)
-
-                    ' (4) パス情報(年月日＋区切り文字＋I/O水道パスワード) ★注意（写真のパスをホストマシンID（パス２）の認証に併用しているので無くなってはいけない）
-
-                    ' パス情報を書き込み
-                    Dim sw As New IO.StreamWriter(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_TXT, False, System.Text.Encoding.GetEncoding(932))
-                    sw.Write(
-                        gstrPerson(0) & KAIGYO & _
-                        gstrPerson(1) & KAIGYO & _
-                        gstrPerson(2) & KAIGYO & _
-                        gstrPerson(3) & KAIGYO & _
-                        gstrPerson(4))
-                    sw.Close()
-
-                    '暗号化
-                    ClsCommom.EncryptFile(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_TXT, PASS_KEY)
-
-                    'パス情報を削除
-                    Dim fi As New System.IO.FileInfo(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_TXT)
-                    fi.Delete()
-
-                    'ファイルのリネーム（ファイルの移動）　または　ファイルの削除
-                    If System.IO.File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_ENC) Then
-                        '★ 「loginpas.ENC」がある時
-                        Dim fi2 As System.IO.FileInfo
-                        ' 「loginpas.ENC」を削除
-                        fi2 = New System.IO.FileInfo(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_ENC)
-                        fi2.Delete()
-                        ' 「loginpas.TEM」を「loginpas.ENC」に名前を変更(移動)
-                        Dim fiTEM2 As New System.IO.FileInfo(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_TMP)
-                        fiTEM2.MoveTo(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_ENC)
-                    End If
-
-                    If System.IO.File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_DEL) Then
-                        '★ 「loginpas.DEL」がある時
-                        Dim fiDel2 As System.IO.FileInfo
-                        ' 「loginpas.DEL」を削除
-                        fiDel2 = New System.IO.FileInfo(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_DEL)
-                        fiDel2.Delete()
-                    End If
-                Catch ex As Exception
-                    Class99log.LogTextLogWrite(LOG_PATH, ex.ToString, LOG_NAME)
-                End Try
-
-                boSampleMode = False
-                Me.ChkBoxSampleMode.Checked = False
+                Call LicenseAuthInfoSet(sSeihinPS)
                 iLicenceMode = 10
                 Call f_menu_select(0, 1)
                 Call f_menu_select(6, 3)
@@ -328,8 +199,231 @@ Partial Public Class Form01Main
 
     End Sub
 
+    ''' <summary>
+    ''' 認証成功時の処理：製品版として認証用レジストリ・旧シリーズレジストリ・パス情報を設定する
+    ''' </summary>
+    ''' <param name="sSeihinPS">製品PS</param>
+    Private Sub LicenseAuthInfoSet(ByVal sSeihinPS As String)
+        '===================================================================================
+
+        '   認証用レジストリの設定
+
+        '===================================================================================
+        Dim RegUser As Microsoft.Win32.RegistryKey
+        '----------------------------------------
+        '   I/Oに設定
+        '----------------------------------------
+        'HKEY_CURRENT_USER_Softwareキーを開く
+        RegUser = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(REG_SUB_KEY_SETTING_PATH, True)
+        'パスワードとサンプルモードに設定
+        RegUser.SetValue(REG_KEY_SEIHIN_PS, sSeihinPS, Microsoft.Win32.RegistryValueKind.String)
+        RegUser.SetValue(REG_KEY_SAMPLE, REG_VALUE_SAMPLE, Microsoft.Win32.RegistryValueKind.String)
+        RegUser.SetValue(REG_KEY_CHECK, REG_VALUE_EXCEL, Microsoft.Win32.RegistryValueKind.String)
+        'HKEY_CURRENT_USER_Softwareキーを閉じる
+        RegUser.Close()
+
+        ' 旧ｼﾘｰｽﾞ(地番BANK,額面BANK等々)ﾚｼﾞｽﾄﾘ情報
+        Try
+            Dim RegOldSoftSetup01 As Microsoft.Win32.RegistryKey     ' 地番BANK\Setup
+            Dim RegOldSoftSetup02 As Microsoft.Win32.RegistryKey     ' 額面BANK\Setup
+            Dim RegOldSoftSetup03 As Microsoft.Win32.RegistryKey     ' BANK-OPT\Setup
+            Dim RegOldSoftSetup04 As Microsoft.Win32.RegistryKey     ' ま～く
+
+            '===================================================================================
+            '   旧ｼﾘｰｽﾞでCDｷｰを入力させない為とパスを自動入力にしとく為　※データ作成用にパスのみ設定
+            '===================================================================================
+            'HKEY_CURRENT_USER_Softwareキーを開く
+            RegOldSoftSetup01 = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(REG_OLD_SOFT_KEY_PATH01_SETUP, True)
+            If RegOldSoftSetup01 Is Nothing Then
+                '   キーがない場合は、キーを作成する
+                RegOldSoftSetup01 = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(REG_OLD_SOFT_KEY_PATH01_SETUP)
+            End If
+            '「SC」の値を「1」とにする
+            RegOldSoftSetup01.SetValue(REG_OLD_SOFT_KEY_OK, REG_OLD_SOFT_VALUE_1, Microsoft.Win32.RegistryValueKind.String)
+            '「HKEY_CURRENT_USER_Softwareキー」を閉じる
+            RegOldSoftSetup01.Close()
+            'HKEY_CURRENT_USER_Softwareキーを開く
+            RegOldSoftSetup02 = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(REG_OLD_SOFT_KEY_PATH02_SETUP, True)
+            If RegOldSoftSetup02 Is Nothing Then
+                '   キーがない場合は、キーを作成する
+                RegOldSoftSetup02 = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(REG_OLD_SOFT_KEY_PATH02_SETUP)
+            End If
+            '「SC」の値を「1」とにする
+            RegOldSoftSetup02.SetValue(REG_OLD_SOFT_KEY_OK, REG_OLD_SOFT_VALUE_1, Microsoft.Win32.RegistryValueKind.String)
+            '「HKEY_CURRENT_USER_Softwareキー」を閉じる
+            RegOldSoftSetup02.Close()
+            'HKEY_CURRENT_USER_Softwareキーを開く
+            RegOldSoftSetup03 = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(REG_OLD_SOFT_KEY_PATH03_SETUP, True)
+            If RegOldSoftSetup03 Is Nothing Then
+                '   キーがない場合は、キーを作成する
+                RegOldSoftSetup03 = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(REG_OLD_SOFT_KEY_PATH03_SETUP)
+            End If
+            '「SC」の値を「1」とにする
+            RegOldSoftSetup03.SetValue(REG_OLD_SOFT_KEY_OK, REG_OLD_SOFT_VALUE_1, Microsoft.Win32.RegistryValueKind.String)
+            '「HKEY_CURRENT_USER_Softwareキー」を閉じる
+            RegOldSoftSetup03.Close()
+            'HKEY_CURRENT_USER_Softwareキーを開く
+            RegOldSoftSetup04 = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(REG_OLD_SOFT_KEY_PATH04, True)
+            If RegOldSoftSetup04 Is Nothing Then
+                '   キーがない場合は、キーを作成する
+                RegOldSoftSetup04 = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(REG_OLD_SOFT_KEY_PATH04)
+            End If
+            RegOldSoftSetup04.SetValue(REG_OLD_SOFT_KEY_CHECK, REG_OLD_SOFT_VALUE_EXCEL, Microsoft.Win32.RegistryValueKind.String)
+            RegOldSoftSetup04.SetValue(REG_OLD_SOFT_KEY_DATAEXCEL, REG_OLD_SOFT_VALUE_OK, Microsoft.Win32.RegistryValueKind.String)
+            '「HKEY_CURRENT_USER_Softwareキー」を閉じる
+            RegOldSoftSetup04.Close()
+
+            '-------------------
+            '　認証情報作成
+            '-------------------
+            ' ﾊﾟｽ(Pass)情報の配列初期化
+            gstrPerson = New String(4) {}
+
+            ' 共通関数に かっこ 1〜4 まで、セット！
+            gstrPerson = ClsCommom.DisplayTypeAndAddress(True)
+
+            ' 拡縮・正規サイズ追加(DisplayTypeAndAddress)
+            ' (1) 出力処理情報
+            '  200601XX:OFF / 20060901:ON         '2006/09/20
+            gstrPerson(2) = CStr(True)
+
+            ' ４：マイコレクション・地番bank　社員情報出力  2007/03/16
+            gstrPerson(3) = CStr(False)
+
+            ' (4) パス情報(年月日＋区切り文字＋I/O水道パスワード) ★注意（写真のパスをホストマシンID（パス２）の認証に併用しているので無くなってはいけない）
+
+            ' パス情報を書き込み
+            Dim sw As New IO.StreamWriter(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_TXT, False, System.Text.Encoding.GetEncoding(932))
+            sw.Write(
+                gstrPerson(0) & KAIGYO & _
+                gstrPerson(1) & KAIGYO & _
+                gstrPerson(2) & KAIGYO & _
+                gstrPerson(3) & KAIGYO & _
+                gstrPerson(4))
+            sw.Close()
+
+            '暗号化
+            ClsCommom.EncryptFile(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_TXT, PASS_KEY)
+
+            'パス情報を削除
+            Dim fi As New System.IO.FileInfo(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_TXT)
+            fi.Delete()
+
+            'ファイルのリネーム（ファイルの移動）　または　ファイルの削除
+            If System.IO.File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_ENC) Then
+                '★ 「loginpas.ENC」がある時
+                Dim fi2 As System.IO.FileInfo
+                ' 「loginpas.ENC」を削除
+                fi2 = New System.IO.FileInfo(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_ENC)
+                fi2.Delete()
+                ' 「loginpas.TEM」を「loginpas.ENC」に名前を変更(移動)
+                Dim fiTEM2 As New System.IO.FileInfo(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_TMP)
+                fiTEM2.MoveTo(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_ENC)
+            End If
+
+            If System.IO.File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_DEL) Then
+                '★ 「loginpas.DEL」がある時
+                Dim fiDel2 As System.IO.FileInfo
+                ' 「loginpas.DEL」を削除
+                fiDel2 = New System.IO.FileInfo(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & PASS_DEL)
+                fiDel2.Delete()
+            End If
+        Catch ex As Exception
+            Class99log.LogTextLogWrite(LOG_PATH, ex.ToString, LOG_NAME)
+        End Try
+
+        boSampleMode = False
+        Me.ChkBoxSampleMode.Checked = False
+    End Sub
+
+    Private Sub Btn_License_ServerAuth_Click(sender As Object, e As EventArgs) Handles Btn_License_ServerAuth.Click
+        Dim objCursor As Cursor = Cursor.Current
+        Cursor.Current = Cursors.WaitCursor
+
+        Dim AuthMessage As String = ""
+        Try
+            '----------------------------------------------------
+            '   サーバー認証処理
+            '----------------------------------------------------
+            Dim sSeihinID As String = ""
+            Dim sHDD As String = ""
+            Dim sCPU As String = ""
+            Dim sBIOS As String = ""
+            ' 認証情報設定
+            ClsCommom.getAuthInfomation(False, sSeihinID, "", "", sHDD, sCPU, sBIOS)
+            ' ユーザーIDとサーバー認証パスワード
+            Dim sUserID As String = TextBox_License_ServerPassword_01.Text
+            Dim sServerPass As String = TextBox_License_ServerPassword_02.Text & TextBox_License_ServerPassword_03.Text
+
+            ' Web-Serverから認証情報を取得
+            Dim strGetData As String = ClsCommom.WebRequestConnection("AUTH", sUserID, sServerPass, sSeihinID, sHDD, sCPU, sBIOS)
+            If strGetData = "" Then
+                ' 認証情報がない時
+                Cursor.Current = objCursor
+                AuthMessage = "認証サーバーと接続出来ませんでした。" & vbNewLine & _
+                    "ネットワーク接続をご確認ください。" & vbNewLine & _
+                    "なおセキュリティソフトのファイアウォール機能等で" & vbNewLine & _
+                    "「ひな形Bank」からのアクセスが遮断されている場合は、" & vbNewLine & _
+                    "インターネットへのアクセスの設定を許可してください。" & vbNewLine & _
+                    "ネットワーク接続をご確認ください。"
+                Call MsgBox(AuthMessage, MsgBoxStyle.Critical, APP_NAME & "-ライセンス認証")
+                TextBox_License_ServerPassword_01.Focus()
+                Exit Sub
+            End If
+
+            ' 認証フラグ　'ok'ならば認証完了
+            If strGetData.Substring(strGetData.LastIndexOf("FLG=") + 4, 2) = "OK" Then
+                Call LicenseAuthInfoSet(ClsCommom.getSehinPS(sSeihinID))
+                ' サーバー認証パスワード（認証解除に使用）
+                Dim RegUser As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(REG_SUB_KEY_SETTING_PATH, True)
+                RegUser.SetValue(REG_KEY_SERVER_ID, sServerPass, Microsoft.Win32.RegistryValueKind.String)
+                RegUser.Close()
+
+                iLicenceMode = 10
+                Call f_menu_select(0, 1)
+                Call f_menu_select(6, 3)
+
+                Cursor.Current = objCursor
+                AuthMessage = "認証が成功しました。" & vbNewLine & "製品版としてご利用いただけます。"
+                MsgBox(AuthMessage, MsgBoxStyle.Information, APP_NAME & "-ライセンス認証")
+                Exit Sub
+            End If
+
+            '-----------------------------------------------------------------------------------------------
+            ' ERROR
+            '-----------------------------------------------------------------------------------------------
+            Dim sErrCode As String = strGetData.Substring(strGetData.LastIndexOf("ERROR=") + 6, 3)
+            Dim sErrMess As String = ""
+            Select Case sErrCode
+                Case "101" '認証パスワード不一致
+                    sErrMess = "パスワードに誤りがあります。" & vbNewLine & _
+                    "正しいサーバー認証パスワードを入力してください。"
+                Case "103" '利用可能回数オーバー
+                    sErrMess = "利用可能回数が上限に達しております。" & vbNewLine & _
+                    "弊社サポートセンタへお問い合わせください。"
+            End Select
+            Cursor.Current = objCursor
+            AuthMessage = "認証エラーコード:" & sErrCode & vbNewLine & sErrMess
+            MsgBox(AuthMessage, CType(MsgBoxStyle.ApplicationModal + MsgBoxStyle.DefaultButton1 + MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, MsgBoxStyle), APP_NAME & "-ライセンス認証")
+            TextBox_License_ServerPassword_01.Focus()
+
+        Catch ex As Exception
+            Call Class99log.LogTextLogWrite(LOG_PATH, ex.ToString, LOG_NAME)
+            Cursor.Current = objCursor
+            AuthMessage = "Server認証失敗。"
+            MsgBox(AuthMessage, MsgBoxStyle.Critical, APP_NAME & "-ライセンス認証")
+            TextBox_License_ServerPassword_01.Focus()
+        End Try
+    End Sub
+
     Private Sub Btn_License_ServerAuthChange_Click(sender As Object, e As EventArgs) Handles Btn_License_ServerAuthChange.Click
         iLicenceMode = 1
+        Call f_menu_select(0, 1)
+        Call f_menu_select(6, 3)
+    End Sub
+
+    Private Sub Btn_License_FaxAuthChange_Click(sender As Object, e As EventArgs) Handles Btn_License_FaxAuthChange.Click
+        iLicenceMode = 2
         Call f_menu_select(0, 1)
         Call f_menu_select(6, 3)
     End Sub
@@ -343,6 +437,24 @@ Partial Public Class Form01Main
     Private Sub TextBox_License_FaxPassword_02_TextChanged(sender As Object, e As EventArgs) Handles TextBox_License_FaxPassword_02.TextChanged
         If TextBox_License_FaxPassword_02.Text.Length >= 5 Then
             Btn_License_FaxAuth.Focus()
+        End If
+    End Sub
+
+    Private Sub TextBox_License_ServerPassword_01_TextChanged(sender As Object, e As EventArgs) Handles TextBox_License_ServerPassword_01.TextChanged
+        If TextBox_License_ServerPassword_01.Text.Length >= 5 Then
+            TextBox_License_ServerPassword_02.Focus()
+        End If
+    End Sub
+
+    Private Sub TextBox_License_ServerPassword_02_TextChanged(sender As Object, e As EventArgs) Handles TextBox_License_ServerPassword_02.TextChanged
+        If TextBox_License_ServerPassword_02.Text.Length >= 5 Then
+            TextBox_License_ServerPassword_03.Focus()
+        End If
+    End Sub
+
+    Private Sub TextBox_License_ServerPassword_03_TextChanged(sender As Object, e As EventArgs) Handles TextBox_License_ServerPassword_03.TextChanged
+        If TextBox_License_ServerPassword_03.Text.Length >= 5 Then
+            Btn_License_ServerAuth.Focus()
         End If
     End Sub
 
