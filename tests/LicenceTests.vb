@@ -31,11 +31,6 @@ Public Class LicenceTests
         Registry.CurrentUser.CreateSubKey(Class01define.REG_SUB_KEY_SETTING_PATH).SetValue(name, value)
     End Sub
 
-    ''' <summary>Points the program's URLs at 127.0.0.1:port, as http_proxy does for the program.</summary>
-    Private Shared Sub ProxyTo(port As Integer)
-        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & port & "/")
-    End Sub
-
     Private Function ServerAuth() As List(Of String)
         form.TextBox_License_ServerPassword_01.Text = "user1"
         form.TextBox_License_ServerPassword_02.Text = "12345"

@@ -25,6 +25,11 @@ Friend Module Ui
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Points the program's URLs at 127.0.0.1:port, as http_proxy does for the program.</summary>
+    Sub ProxyTo(port As Integer)
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & port & "/")
+    End Sub
+
     Function GetField(form As Object, name As String) As Object
         Return form.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
     End Function
@@ -32,6 +37,20 @@ Friend Module Ui
     Sub SetField(form As Object, name As String, value As Object)
         form.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, value)
     End Sub
+
+    Private dialogAnswer As Action(Of Form)
+
+    ''' <summary>
+    ''' As below; another modal window is answered by the given action, and its type name is recorded.
+    ''' </summary>
+    Function Answering(action As Action, dialog As Action(Of Form)) As List(Of String)
+        dialogAnswer = dialog
+        Try
+            Return Answering(action)
+        Finally
+            dialogAnswer = Nothing
+        End Try
+    End Function
 
     ''' <summary>
     ''' Runs the action and answers each message box it shows, in turn with the given answers (OK
@@ -43,7 +62,13 @@ Friend Module Ui
         AddHandler timer.Tick,
             Sub()
                 Dim box As Form = Application.OpenForms(Application.OpenForms.Count - 1)
-                If box.GetType().Name <> "MessageBoxForm" Then Return
+                If box.GetType().Name <> "MessageBoxForm" Then
+                    If box.Modal AndAlso dialogAnswer IsNot Nothing Then
+                        texts.Add(box.GetType().Name)
+                        dialogAnswer(box)
+                    End If
+                    Return
+                End If
                 texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
                 box.DialogResult = If(texts.Count <= answers.Length, answers(texts.Count - 1), DialogResult.OK)
                 box.Close()

@@ -103,6 +103,7 @@ Partial Public Class Form01Main
                     Else
                         DATA_PATH = DATA_PATH_DEFAULT
                     End If
+                    Call NewFileListSet(0)
                 ElseIf iMenu = 7 Then
                     ' サポート：バージョン番号
                     Lbl_Support_VersionNo.Text = My.Application.Info.Version.ToString()
@@ -730,10 +731,90 @@ Partial Public Class Form01Main
     End Sub
 #End Region
 
+#Region " 新規作成・開く 処理"
+    ''' <summary>
+    ''' 新規作成のリストを設定する（0:カテゴリー 1:タイプ 2:ファイル）。前回の選択を選択し直す
+    ''' </summary>
+    ''' <param name="iList">設定するリスト</param>
+    Private Sub NewFileListSet(ByVal iList As Integer)
+        Dim cmbList() As ComboBox = {CmbBox_New_Category, CmbBox_New_Type, CmbBox_New_File}
+        Dim sSelect() As String = {"", "", ""}
+        ClsCommom.getNewFileSelect(boSampleMode, sSelect(0), sSelect(1), sSelect(2))
+
+        ' DATA_PATH\カテゴリー\タイプ\ファイル
+        Dim sPath As String = DATA_PATH
+        For i As Integer = 0 To iList - 1
+            sPath = sPath & "\" & cmbList(i).Text
+        Next
+
+        cmbList(iList).Items.Clear()
+        cmbList(iList).Items.Add(CMB_NEW_SELECT_MSG)
+        If Directory.Exists(sPath) Then
+            Dim sNames() As String = If(iList < 2, Directory.GetDirectories(sPath), Directory.GetFiles(sPath))
+            Array.Sort(sNames)
+            For Each sName As String In sNames
+                cmbList(iList).Items.Add(Path.GetFileName(sName))
+            Next
+        End If
+        cmbList(iList).SelectedIndex = Math.Max(0, cmbList(iList).Items.IndexOf(sSelect(iList)))
+    End Sub
+
+    Private Sub CmbBox_New_Category_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbBox_New_Category.SelectedIndexChanged
+        Call NewFileListSet(1)
+    End Sub
+
+    Private Sub CmbBox_New_Type_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbBox_New_Type.SelectedIndexChanged
+        Call NewFileListSet(2)
+    End Sub
+
+    Private Sub BtnNew_Open_Click(sender As Object, e As EventArgs) Handles BtnNew_Open.Click, BtnNew_Sample.Click
+        ' ガイド（「表示しない」が登録済みで、再表示がチェックされていない時は表示しない）
+        If Not ClsCommom.getRibbonMsg() Or ChkBox_New_GuideShow.Checked Then
+            Using frmGuide As New Form02RibbonMsg
+                frmGuide.ShowDialog(Me)
+            End Using
+        End If
+
+        ' 選択を登録し、ひな形を開く
+        Dim sCategory As String = CmbBox_New_Category.Text
+        Dim sType As String = CmbBox_New_Type.Text
+        Dim sFileName As String = CmbBox_New_File.Text
+        ClsCommom.setNewFileSelect(boSampleMode, sCategory, sType, sFileName)
+        Call ExcelFile_Open(DATA_PATH & "\" & sCategory & "\" & sType & "\" & sFileName)
+    End Sub
+
+    Private Sub Btn_FileOpen_Click(sender As Object, e As EventArgs) Handles Btn_FileOpen_FileOpen.Click, Btn_FileOpen_LayoutOpen.Click
+        OpenFileDialog1.FileName = ""
+        OpenFileDialog1.Filter = "Excelファイル(*.xls;*.xlsx;*.xlsm)|*.xls;*.xlsx;*.xlsm"
+        If OpenFileDialog1.ShowDialog(Me) = DialogResult.OK Then
+            Call ExcelFile_Open(OpenFileDialog1.FileName)
+        End If
+    End Sub
+
+    Private Sub ExcelFile_Open(ByVal sFilePath As String)
+        Try
+            Call System.Diagnostics.Process.Start(sFilePath)
+        Catch ex As Exception
+            Call Class99log.LogTextLogWrite(LOG_PATH, ex.ToString, LOG_NAME)
+            MsgBox("Excelがインストールされていない、" & KAIGYO & "もしくは指定したファイルが見つかりません。", CType(MsgBoxStyle.ApplicationModal + MsgBoxStyle.DefaultButton1 + MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, MsgBoxStyle), APP_NAME)
+        End Try
+    End Sub
+#End Region
+
 #Region " I/O連携関数 仮関数"
 #End Region
 
 #Region " Imemo最新情報取得 WEBアクセス"
+    Private Sub BtnMenu01_Infomation_Click(sender As Object, e As EventArgs) Handles BtnMenu01_Infomation.Click
+        ' 新着情報
+        WebBrowserInfomation.Navigate(HINAGATA_INFOMATION)
+        ' バージョン情報（サーバーの最新バージョンと異なる時は更新のお知らせ）
+        If ClsCommom.IsVersionInternetConnected() AndAlso ClsCommom.VersionRequest() <> My.Application.Info.Version.ToString() Then
+            WebBrowserVersionInfo.Navigate(VERSION_INFO_UPDATE)
+        Else
+            WebBrowserVersionInfo.Navigate(VERSION_INFO_LATEST)
+        End If
+    End Sub
 #End Region
 
 #Region " 内部関数 サポート情報関連 処理"

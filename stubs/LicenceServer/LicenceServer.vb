@@ -27,25 +27,28 @@ Public Module LicenceServer
     End Function
 
     Private Sub Serve(listener As TcpListener, latestVersion As String)
-        Try
-            Do
-                Using client As TcpClient = listener.AcceptTcpClient(), stream As NetworkStream = client.GetStream()
-                    Dim reader As New StreamReader(stream, Encoding.ASCII)
-                    ' Through a proxy the request line holds the whole URL: "GET http://host/page.php?... HTTP/1.1".
-                    Dim request() As String = reader.ReadLine().Split(" "c)
-                    Do While reader.ReadLine() <> ""
-                    Loop
-                    Dim body As String = If(request(1).Contains("HinagataVersionInfo.php"), "VER=" & latestVersion, "FLG=NG" & vbLf & "ERROR=101")
-                    Dim content() As Byte = Encoding.ASCII.GetBytes(body)
-                    Dim head() As Byte = Encoding.ASCII.GetBytes("HTTP/1.1 200 OK" & vbCrLf & "Content-Type: text/plain" & vbCrLf &
-                        "Content-Length: " & content.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
-                    stream.Write(head, 0, head.Length)
-                    If request(0) <> "HEAD" Then stream.Write(content, 0, content.Length)
-                End Using
-            Loop
-        Catch ex As SocketException
-            ' The listener was stopped.
-        End Try
+        Do
+            Dim accepted As TcpClient
+            Try
+                accepted = listener.AcceptTcpClient()
+            Catch ex As Exception
+                ' SocketException or InvalidOperationException: the listener was stopped.
+                Return
+            End Try
+            Using client As TcpClient = accepted, stream As NetworkStream = client.GetStream()
+                Dim reader As New StreamReader(stream, Encoding.ASCII)
+                ' Through a proxy the request line holds the whole URL: "GET http://host/page.php?... HTTP/1.1".
+                Dim request() As String = reader.ReadLine().Split(" "c)
+                Do While reader.ReadLine() <> ""
+                Loop
+                Dim body As String = If(request(1).Contains("HinagataVersionInfo.php"), "VER=" & latestVersion, "FLG=NG" & vbLf & "ERROR=101")
+                Dim content() As Byte = Encoding.ASCII.GetBytes(body)
+                Dim head() As Byte = Encoding.ASCII.GetBytes("HTTP/1.1 200 OK" & vbCrLf & "Content-Type: text/plain" & vbCrLf &
+                    "Content-Length: " & content.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
+                stream.Write(head, 0, head.Length)
+                If request(0) <> "HEAD" Then stream.Write(content, 0, content.Length)
+            End Using
+        Loop
     End Sub
 
 End Module
