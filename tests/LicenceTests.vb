@@ -126,6 +126,47 @@ Public Class LicenceTests
     End Sub
 
     <Fact>
+    Public Sub RemovalScreenFollowsTheServerAuthenticationAndTheServerRefusesTheRemoval()
+        Dim server As TcpListener = LicenceServer.LicenceServer.Start(0, "1.0.0.0")
+        Try
+            ProxyTo(CType(server.LocalEndpoint, IPEndPoint).Port)
+            SetField(form, "iLicenceMode", 10)
+            Click(form.PicBox_Menu06)
+            Click(form.Btn_License_Release_Show)
+            Assert.True(form.PanelMenu06_30.Visible)
+
+            SetSetting(Class01define.REG_KEY_SERVER_ID, "1234567890")
+            Click(form.Btn_License_Release_Show)
+            Assert.True(form.PanelMenu06_20.Visible)
+            form.TextBox_License_ServerAuth_Release_01.Text = "user1"
+            form.TextBox_License_ServerAuth_Release_02.Text = "12345"
+            form.TextBox_License_ServerAuth_Release_03.Text = "67890"
+            Dim texts As List(Of String) = Answering(Sub() Click(form.Btn_License_ServerAuth_Delete), DialogResult.Yes)
+            Assert.Equal({"認証エラーコード:101" & vbNewLine & "パスワードに誤りがあります。" & vbNewLine &
+                          "正しいサーバー認証パスワードを入力してください。"}, texts.Skip(1))
+            Assert.Equal("1234567890", Setting(Class01define.REG_KEY_SERVER_ID))
+            Assert.True(form.PanelMenu06_20.Visible)
+        Finally
+            server.Stop()
+        End Try
+        ' Without the server, the removal screen is the local one.
+        Click(form.Btn_License_Release_Show)
+        Assert.True(form.PanelMenu06_30.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub CancelAndReturnButtonsShowTheirPanels()
+        Dim buttons As New Dictionary(Of Button, Panel) From {
+            {form.Btn_License_ServerAuth_Cancel, form.PanelMenu06_10}, {form.Btn_License_ReAuth_Fax, form.PanelMenu06_02},
+            {form.Btn_License_ReAuth_Server, form.PanelMenu06_01}, {form.Btn_License_LocalRelease_Cancel, form.PanelMenu06_10},
+            {form.Btn_License_LocalReleaseReturn, form.PanelMenu06_01}}
+        For Each button In buttons
+            Click(button.Key)
+            Assert.True(button.Value.Visible, button.Key.Name)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub StartWithAnotherComputersProductIdReportsAndReplacesIt()
         Dim thisComputer As String = Setting(Class01define.REG_KEY_SEIHIN_ID).Substring(0, 5)
         SetSetting(Class01define.REG_KEY_SEIHIN_ID, If(thisComputer = "99999", "88888", "99999") & "-11111")
