@@ -1,8 +1,6 @@
-Imports System.Collections
-Imports System.Configuration.Install
 Imports System.IO
 
-''' <summary>The custom action as the Windows Installer host runs it after install.</summary>
+''' <summary>The custom action as the Windows Installer host runs it after install (the README's example).</summary>
 Public Class CustomActionTests
 
     Private Const INSTALLER_NAME As String = "ひな形Bank標準テンプレート201507_01.exe"
@@ -19,13 +17,7 @@ Public Class CustomActionTests
         Directory.CreateDirectory(dir)
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, INSTALLER_NAME), dir & INSTALLER_NAME)
 
-        Dim action As New CustomAction.Installer()
-        action.Context = New InstallContext()
-        action.Context.Parameters("name") = "ひな形Bank2014"
-        action.Context.Parameters("dir") = dir
-        Dim savedState As New Hashtable()
-        action.Install(savedState)
-        action.Commit(savedState)
+        CustomActionExample.Example.Main({dir})
 
         Assert.Equal({"Description=ひな形Bank2014標準テンプレート",
                       "TargetPath=" & commonData & "\ひな形Bank2014標準テンプレート",

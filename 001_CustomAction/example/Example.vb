@@ -5,7 +5,7 @@
 Imports System.Collections
 Imports System.Configuration.Install
 
-Module Example
+Public Module Example
 
     Sub Main(args As String())
         Dim dir As String = If(args.Length > 0, args(0), AppDomain.CurrentDomain.BaseDirectory)
