@@ -95,6 +95,7 @@ Public Class Class02Common
                 'Unknown Version
                 sVersion = "不明"
             End If
+            Return True
 
         Catch ex As Exception
             sVersion = "未インストール"
@@ -736,7 +737,7 @@ Public Class Class02Common
             Dim reader = New StreamReader(strPage, enc)
             Dim WK_text = reader.ReadToEnd
 
-            sRet = WK_text.Substring(WK_text.LastIndexOf("VER=") + 4, 7)
+            If WK_text.LastIndexOf("VER=") >= 0 Then sRet = WK_text.Substring(WK_text.LastIndexOf("VER=") + 4, 7)
             reader.Close()
             'マウスカーソルをデフォルトに戻す
             Cursor.Current = oldCursor

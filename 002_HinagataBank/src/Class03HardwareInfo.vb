@@ -42,7 +42,7 @@ Public Class Class03HardwareInfo
             ' If WMI reports several instances, each pass overwrites the value, so the last one
             ' enumerated is returned.
             For Each objItem In objItems
-                boadSerial = objItem.version
+                boadSerial = objItem.SerialNumber
             Next
 
             Return boadSerial

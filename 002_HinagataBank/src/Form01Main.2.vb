@@ -145,7 +145,7 @@ Partial Public Class Form01Main 'メインフォーム
             CmbBox_MyOffice_ExtraList1.DataSource = dsXML_DATA3
             CmbBox_MyOffice_ExtraList1.DisplayMember = "ExtraValue"
             CmbBox_MyOffice_ExtraList1.ValueMember = "ExtraCode"
-            CmbBox_MyOffice_ExtraList2.SelectedValue = 0
+            CmbBox_MyOffice_ExtraList1.SelectedValue = 0
 
             ' A second DataTable is built from the same file on purpose. Two combos bound to one
             ' DataTable share a CurrencyManager in the form's BindingContext, so picking TEL in
@@ -175,7 +175,7 @@ Partial Public Class Form01Main 'メインフォーム
                 CmbBox_MyOffice_UpdateNo.Text = CStr(regKey.GetValue(Class01define.REG_KEY_LICENSE_UPDATENO))
                 TextBox_MyOffice_LicenseNo.Text = CStr(regKey.GetValue(Class01define.REG_KEY_LICENSE_NO))
                 TextBox_MyOffice_Company_Name.Text = CStr(regKey.GetValue(Class01define.REG_KEY_COMPANY_NAME))
-                Dim tmp As String = CStr(regKey.GetValue(Class01define.REG_KEY_POST_NO))
+                Dim tmp As String = CStr(regKey.GetValue(Class01define.REG_KEY_POST_NO, ""))
                 ' The postal code is saved as one hyphenated string. For example, "123-4567" fills
                 ' the front box with "123" and the rear box with "4567". Without a hyphen the
                 ' split boxes stay unchanged, while the masked box still gets the whole value.
@@ -184,7 +184,7 @@ Partial Public Class Form01Main 'メインフォーム
                     TextBox_MyOffice_PostNo_F.Text = data(0)
                     TextBox_MyOffice_PostNo_R.Text = data(1)
                 End If
-                TextBox_MyOffice_PostNo.Text = CStr(regKey.GetValue(Class01define.REG_KEY_POST_NO))
+                TextBox_MyOffice_PostNo.Text = CStr(regKey.GetValue(Class01define.REG_KEY_POST_NO, ""))
                 TextBox_MyOffice_Address.Text = CStr(regKey.GetValue(Class01define.REG_KEY_ADDRESS))
                 CmbBox_MyOffice_ExtraList1.Text = CStr(regKey.GetValue(Class01define.REG_KEY_EXTRA_LIST1))
                 TextBox_MyOffice_ExtraText1.Text = CStr(regKey.GetValue(Class01define.REG_KEY_EXTRA_TEXT1))
@@ -203,6 +203,8 @@ Partial Public Class Form01Main 'メインフォーム
             'エラーが発生したときの報告
             Class99log.LogTextLogWrite(Class01define.LOG_PATH, ex.ToString(), Class01define.LOG_NAME)
 
+        Finally
+            If Not regKey Is Nothing Then regKey.Close()
         End Try
     End Sub
 
