@@ -737,7 +737,8 @@ Public Class Class02Common
             Dim reader = New StreamReader(strPage, enc)
             Dim WK_text = reader.ReadToEnd
 
-            If WK_text.LastIndexOf("VER=") >= 0 Then sRet = WK_text.Substring(WK_text.LastIndexOf("VER=") + 4, 7)
+            Dim iVer As Integer = WK_text.LastIndexOf("VER=")
+            If iVer >= 0 Then sRet = WK_text.Substring(iVer + 4, 7)
             reader.Close()
             'マウスカーソルをデフォルトに戻す
             Cursor.Current = oldCursor

@@ -184,7 +184,7 @@ Partial Public Class Form01Main 'メインフォーム
                     TextBox_MyOffice_PostNo_F.Text = data(0)
                     TextBox_MyOffice_PostNo_R.Text = data(1)
                 End If
-                TextBox_MyOffice_PostNo.Text = CStr(regKey.GetValue(Class01define.REG_KEY_POST_NO, ""))
+                TextBox_MyOffice_PostNo.Text = tmp
                 TextBox_MyOffice_Address.Text = CStr(regKey.GetValue(Class01define.REG_KEY_ADDRESS))
                 CmbBox_MyOffice_ExtraList1.Text = CStr(regKey.GetValue(Class01define.REG_KEY_EXTRA_LIST1))
                 TextBox_MyOffice_ExtraText1.Text = CStr(regKey.GetValue(Class01define.REG_KEY_EXTRA_TEXT1))
