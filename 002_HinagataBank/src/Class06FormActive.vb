@@ -31,15 +31,15 @@ Public Class Class06FormActive
     ''' 追加フォームをアクティブ化する
     ''' </summary>
     ''' <param name="FormObj">アクティブさせたいフォーム</param>
-    Public Sub Activate2(ByRef FormObj As Form)
+    Public Sub Activate(ByRef FormObj As Form)
         ' 現在最前面にあるウィンドウのスレッド
         Dim intActiveThreadId As Integer
-        ' Activate2したいウィンドウのスレッド
+        ' アクティブ化したいウィンドウのスレッド
         Dim intAttachActiveThreadId As Integer
 
         '現在最前面にあるウィンドウのスレッド
         intActiveThreadId = GetWindowThreadProcessId(GetForegroundWindow(), 0)
-        'Activate2したいウィンドウのスレッドを取得
+        'アクティブ化したいウィンドウのスレッドを取得
         intAttachActiveThreadId = GetWindowThreadProcessId(FormObj.Handle, 0)
 
         ' Joining the form's thread input to the foreground thread's lets Activate take focus away

@@ -286,7 +286,7 @@ Partial Public Class Form01Main 'メインフォーム
         Me.Label_SeihinPS.Visible = False
 
         'フォーム非表示&表示
-        ClsFormActive.Activate2(Me)
+        ClsFormActive.Activate(Me)
 
     End Sub
 End Class

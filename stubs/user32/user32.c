@@ -1,5 +1,5 @@
 /*
- * Stand-in for Windows' user32.dll (the three calls of Class06FormActive.Activate2).
+ * Stand-in for Windows' user32.dll (the three calls of Class06FormActive.Activate).
  * Mono maps user32.dll to its own library, which lacks these entry points; it probes
  * libuser32.dll.so on LD_LIBRARY_PATH first, so this file, built as that library, serves them.
  * There is no Windows foreground window or thread input here: activation is left to Form.Activate.
