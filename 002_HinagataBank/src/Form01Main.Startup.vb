@@ -87,7 +87,7 @@ Partial Public Class Form01Main 'メインフォーム
             Me.SetStyle(ControlStyles.AllPaintingInWmPaint, True)
 
             With Me
-                .Text = Class01define.APP_NAME    '(1)①の定義
+                .Text = Class01define.APP_NAME
                 ' The window is 816 x 537 (680 + 136 by 426 + 111). That leaves room for the 760 x
                 ' 426 frame placed at x = 25, y = 60.
                 .Width = 680 + 136
@@ -96,7 +96,7 @@ Partial Public Class Form01Main 'メインフォーム
 
             '初期設定
             With PicBoxMainFrame
-                .Location = New Point(25, MainFrameLocationY)
+                .Location = New Point(MainFrameLocationX, MainFrameLocationY)
                 .Size = New Size(MainFrameSizeX, MainFrameSizeY)
 
             End With
